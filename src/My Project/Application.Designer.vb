@@ -1,0 +1,13 @@
+Namespace My
+
+    'The start: the application framework opens Form1's default instance as the main window.
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApplication1.Form1
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,68 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program once through its own entry point, on a thread of its own, and runs each
+''' test's steps on that thread, where its forms live.
+''' </summary>
+Friend Module App
+
+    Private ReadOnly Main As Form = Start()
+
+    Private Function Start() As Form
+        Dim program As New Thread(Sub() GetType(WindowsApplication1.Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        program.IsBackground = True
+        program.SetApartmentState(ApartmentState.STA)
+        program.Start()
+        For i As Integer = 1 To 300
+            Dim form As Form = Application.OpenForms("Form1")
+            If form IsNot Nothing AndAlso form.IsHandleCreated AndAlso form.Visible Then Return form
+            Thread.Sleep(100)
+        Next
+        Throw New TimeoutException("Form1 did not open")
+    End Function
+
+    ''' <summary>Runs the steps on the program's thread, with its main window.</summary>
+    Public Sub Ui(steps As Action(Of Form))
+        Main.Invoke(steps, Main)
+    End Sub
+
+    ''' <summary>Opens a sheet through its button on Form1, runs the steps on it and closes it.</summary>
+    Public Sub OnSheet(form1Button As String, sheetName As String, steps As Action(Of Form))
+        Ui(Sub(form1)
+               Press(form1, form1Button)
+               Dim sheet As Form = Application.OpenForms(sheetName)
+               Try
+                   steps(sheet)
+               Finally
+                   sheet.Close()
+               End Try
+           End Sub)
+    End Sub
+
+    Public Sub Press(form As Form, button As String)
+        DirectCast(form.Controls(button), Button).PerformClick()
+    End Sub
+
+    Public Function Boxes(form As Form) As List(Of TextBoxBase)
+        Return form.Controls.OfType(Of TextBoxBase)().ToList()
+    End Function
+
+    Public Function PageSetup(name As String) As String
+        Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup")
+            Return CStr(key.GetValue(name))
+        End Using
+    End Function
+
+    ''' <summary>Asserts the values that every sheet writes before it prints.</summary>
+    Public Sub AssertPrintSetup()
+        For Each name In {"margin_bottom", "margin_top", "margin_left", "margin_right"}
+            Assert.Equal("0", PageSetup(name))
+        Next
+        Assert.Equal("", PageSetup("footer"))
+        Assert.Equal("", PageSetup("header"))
+        Assert.Equal("no", PageSetup("Shrink_To_Fit"))
+    End Sub
+
+End Module
