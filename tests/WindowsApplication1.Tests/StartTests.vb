@@ -3,6 +3,7 @@ Public Class StartTests
 
     <Theory>
     <InlineData("Button1", "Form2", "Button2")>
+    <InlineData("Button2", "Form3", "Button2")>
     <InlineData("Button3", "Form6", "Button4")>
     <InlineData("Button4", "FormEtikett", "Button4")>
     <InlineData("Button5", "FormKort", "Button2")>
@@ -24,6 +25,7 @@ Public Class StartTests
     ' On these sheets Avbryt shows Form1 itself; the close box relies on the closing handlers.
     <Theory>
     <InlineData("Button1", "Form2")>
+    <InlineData("Button2", "Form3")>
     <InlineData("Button5", "FormKort")>
     Public Sub CloseBoxShowsForm1AndWritesDefaults(form1Button As String, sheetName As String)
         Ui(Sub(form1)
