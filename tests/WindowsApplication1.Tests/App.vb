@@ -10,17 +10,23 @@ Friend Module App
 
     Private ReadOnly Main As Form = Start()
 
+    ' Only the program's thread touches Windows Forms until Form1 is up: Mono's X11 driver starts on
+    ' the first thread that does.
     Private Function Start() As Form
-        Dim program As New Thread(Sub() GetType(WindowsApplication1.Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        Dim shown As Form = Nothing
+        Dim ready As New ManualResetEventSlim()
+        Dim program As New Thread(Sub()
+                                      AddHandler Application.Idle, Sub()
+                                                                       shown = Application.OpenForms("Form1")
+                                                                       If shown IsNot Nothing Then ready.Set()
+                                                                   End Sub
+                                      GetType(WindowsApplication1.Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
+                                  End Sub)
         program.IsBackground = True
         program.SetApartmentState(ApartmentState.STA)
         program.Start()
-        For i As Integer = 1 To 300
-            Dim form As Form = Application.OpenForms("Form1")
-            If form IsNot Nothing AndAlso form.IsHandleCreated AndAlso form.Visible Then Return form
-            Thread.Sleep(100)
-        Next
-        Throw New TimeoutException("Form1 did not open")
+        If Not ready.Wait(30000) Then Throw New TimeoutException("Form1 did not open")
+        Return shown
     End Function
 
     ''' <summary>Runs the steps on the program's thread, with its main window.</summary>
