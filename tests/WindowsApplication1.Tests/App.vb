@@ -55,20 +55,28 @@ Friend Module App
         Return form.Controls.OfType(Of TextBoxBase)().ToList()
     End Function
 
-    Public Function PageSetup(name As String) As String
-        Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup")
-            Return CStr(key.GetValue(name))
-        End Using
-    End Function
+    ''' <summary>The values that every sheet writes before it prints.</summary>
+    Public ReadOnly PrintSetup As New Dictionary(Of String, String) From {
+        {"margin_bottom", "0"}, {"margin_top", "0"}, {"margin_left", "0"}, {"margin_right", "0"},
+        {"footer", ""}, {"header", ""}, {"Shrink_To_Fit", "no"}}
 
-    ''' <summary>Asserts the values that every sheet writes before it prints.</summary>
-    Public Sub AssertPrintSetup()
-        For Each name In {"margin_bottom", "margin_top", "margin_left", "margin_right"}
-            Assert.Equal("0", PageSetup(name))
-        Next
-        Assert.Equal("", PageSetup("footer"))
-        Assert.Equal("", PageSetup("header"))
-        Assert.Equal("no", PageSetup("Shrink_To_Fit"))
+    ''' <summary>Defaults that every sheet writes back on close.</summary>
+    Public ReadOnly Defaults As New Dictionary(Of String, String) From {
+        {"footer", "&u&b&d"}, {"header", "&w&bPage &p of &P"}, {"margin_bottom", "0.75"}}
+
+    ''' <summary>Marks the values unset in the page setup key, runs the step and asserts that it wrote them.</summary>
+    Public Sub AssertWrites(values As Dictionary(Of String, String), stepThatWrites As Action)
+        Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+            For Each name In values.Keys
+                key.SetValue(name, "unset")
+            Next
+        End Using
+        stepThatWrites()
+        Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup")
+            For Each pair In values
+                Assert.Equal(pair.Value, CStr(key.GetValue(pair.Key)))
+            Next
+        End Using
     End Sub
 
 End Module

@@ -26,10 +26,9 @@ Public Class SheetTests
                                                     Next
                                                 End Sub
                         closer.Start()
-                        Press(sheet, "Button1")
+                        AssertWrites(PrintSetup, Sub() Press(sheet, "Button1"))
                     End Using
                     Assert.Equal(If(sheetName = "FormKort", 1, 0), reminders)
-                    AssertPrintSetup()
                     For i = 0 To boxes.Count - 1
                         Assert.Equal(i & Typed, boxes(i).Text)
                     Next
@@ -44,8 +43,7 @@ Public Class SheetTests
                 Sub(sheet)
                     Dim before = Texts(sheet)
                     Assert.Equal(boxCount, before.Count)
-                    Press(sheet, "Button1")
-                    AssertPrintSetup()
+                    AssertWrites(PrintSetup, Sub() Press(sheet, "Button1"))
                     Assert.Equal(before, Texts(sheet))
                 End Sub)
     End Sub

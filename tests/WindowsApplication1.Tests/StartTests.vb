@@ -15,10 +15,9 @@ Public Class StartTests
                Assert.True(sheet.Visible)
                Assert.False(form1.Visible)
 
-               Press(sheet, avbryt)
+               AssertWrites(Defaults, Sub() Press(sheet, avbryt))
                Assert.True(sheet.IsDisposed)
                Assert.True(form1.Visible)
-               AssertDefaults()
            End Sub)
     End Sub
 
@@ -30,16 +29,9 @@ Public Class StartTests
     Public Sub CloseBoxShowsForm1AndWritesDefaults(form1Button As String, sheetName As String)
         Ui(Sub(form1)
                Press(form1, form1Button)
-               Application.OpenForms(sheetName).Close()
+               AssertWrites(Defaults, Sub() Application.OpenForms(sheetName).Close())
                Assert.True(form1.Visible)
-               AssertDefaults()
            End Sub)
-    End Sub
-
-    Private Shared Sub AssertDefaults()
-        Assert.Equal("&u&b&d", PageSetup("footer"))
-        Assert.Equal("&w&bPage &p of &P", PageSetup("header"))
-        Assert.Equal("0.75", PageSetup("margin_bottom"))
     End Sub
 
 End Class
