@@ -10,15 +10,14 @@ Public Class Form2
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
 
-        ' The PageSetup key must already exist. Otherwise OpenSubKey returns Nothing and the first
-        ' SetValue throws.
-        With My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        ' CreateSubKey opens the PageSetup key for writing, and makes it where it is missing.
+        With My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
             .SetValue("footer", "&u&b&d")
             .SetValue("header", "&w&bPage &p of &P")
-            .SetValue("margin_bottom", 0.75)
-            .SetValue("margin_top", 1)
-            .SetValue("margin_left", 0.75)
-            .SetValue("margin_right", 0.75)
+            .SetValue("margin_bottom", "0.75")
+            .SetValue("margin_top", "1")
+            .SetValue("margin_left", "0.75")
+            .SetValue("margin_right", "0.75")
             .SetValue("Shrink_To_Fit", "yes")
             .Close()
         End With
@@ -69,7 +68,7 @@ Public Class Form2
         ' Zero margins and a blank header and footer must be in place before DocumentText is set,
         ' because the print preview opens from DocumentCompleted. They stay this way until the
         ' form closes.
-        With My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        With My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
             .SetValue("margin_bottom", "0")
             .SetValue("margin_top", "0")
             .SetValue("margin_left", "0")

@@ -18,8 +18,8 @@ Public Class Form3
     Private Sub onClose() Handles MyBase.FormClosed
         'reset page setup to default
 
-        Dim pageSetup As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
-        ' If the PageSetup key does not exist, OpenSubKey returns Nothing and this line throws.
+        Dim pageSetup As RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
+        ' CreateSubKey makes the PageSetup key where it is missing.
         pageSetup.SetValue("footer", "&u&b&d")
         pageSetup.SetValue("header", "&w&bPage &p of &P")
         pageSetup.SetValue("margin_bottom", "0.75")
@@ -101,8 +101,8 @@ Public Class Form3
 
         'clear header and footer to remove title bar in printing
 
-        Dim pageSetup As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
-        ' If the PageSetup key does not exist, OpenSubKey returns Nothing and this line throws.
+        Dim pageSetup As RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
+        ' CreateSubKey makes the PageSetup key where it is missing.
         ' Registry values are written as strings, matching how onClose writes them back.
         pageSetup.SetValue("footer", "")
         pageSetup.SetValue("header", "")

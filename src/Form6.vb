@@ -6,13 +6,13 @@ Public Class Form6
 
     Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         ' Writes fixed values, not the ones in place before printing.
-        Dim regKeyHKCU As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        Dim regKeyHKCU As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
         regKeyHKCU.SetValue("footer", "&u&b&d")
         regKeyHKCU.SetValue("header", "&w&bPage &p of &P")
-        regKeyHKCU.SetValue("margin_bottom", 0.75)
-        regKeyHKCU.SetValue("margin_top", 0.75)
-        regKeyHKCU.SetValue("margin_left", 0.75)
-        regKeyHKCU.SetValue("margin_right", 0.75)
+        regKeyHKCU.SetValue("margin_bottom", "0.75")
+        regKeyHKCU.SetValue("margin_top", "0.75")
+        regKeyHKCU.SetValue("margin_left", "0.75")
+        regKeyHKCU.SetValue("margin_right", "0.75")
         regKeyHKCU.SetValue("Shrink_To_Fit", "yes")
         regKeyHKCU.Close()
         Form1.Show()
@@ -40,13 +40,13 @@ Public Class Form6
         ' The browser reads these per-user page settings when it prints, so they must be written
         ' before the preview opens. They stay in effect for all of this user's browser printing
         ' until the form closes.
-        Dim regKeyHKCU As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        Dim regKeyHKCU As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
         regKeyHKCU.SetValue("footer", "")
         regKeyHKCU.SetValue("header", "")
-        regKeyHKCU.SetValue("margin_bottom", 0)
-        regKeyHKCU.SetValue("margin_top", 0)
-        regKeyHKCU.SetValue("margin_left", 0)
-        regKeyHKCU.SetValue("margin_right", 0)
+        regKeyHKCU.SetValue("margin_bottom", "0")
+        regKeyHKCU.SetValue("margin_top", "0")
+        regKeyHKCU.SetValue("margin_left", "0")
+        regKeyHKCU.SetValue("margin_right", "0")
         regKeyHKCU.SetValue("Shrink_To_Fit", "no")
         regKeyHKCU.Close()
 

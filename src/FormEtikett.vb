@@ -7,16 +7,16 @@ Public Class FormEtikett
     ''' Runs for Button4 and the close box alike, resetting page setup to these fixed values.
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
-        'Get the RegistryKey - note the True word at the end - this means 'writable'
+        'Get the RegistryKey for writing - CreateSubKey makes it where it is missing
         Dim RegKey As RegistryKey
-        RegKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        RegKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
 
         RegKey.SetValue("footer", "&u&b&d")
         RegKey.SetValue("header", "&w&bPage &p of &P")
-        RegKey.SetValue("margin_bottom", 0.75)
-        RegKey.SetValue("margin_top", 0.75)
-        RegKey.SetValue("margin_left", 0.75)
-        RegKey.SetValue("margin_right", 0.75)
+        RegKey.SetValue("margin_bottom", "0.75")
+        RegKey.SetValue("margin_top", "0.75")
+        RegKey.SetValue("margin_left", "0.75")
+        RegKey.SetValue("margin_right", "0.75")
         RegKey.SetValue("Shrink_To_Fit", "yes")
         RegKey.Close()
         Form1.Show()
@@ -45,14 +45,14 @@ Public Class FormEtikett
         ' Skriv ut
         Dim RegKey As RegistryKey
         ' These are written before DocumentText is set, since the print preview reads them.
-        RegKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        RegKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
 
         RegKey.SetValue("footer", "")
         RegKey.SetValue("header", "")
-        RegKey.SetValue("margin_bottom", 0)
-        RegKey.SetValue("margin_top", 0)
-        RegKey.SetValue("margin_left", 0)
-        RegKey.SetValue("margin_right", 0)
+        RegKey.SetValue("margin_bottom", "0")
+        RegKey.SetValue("margin_top", "0")
+        RegKey.SetValue("margin_left", "0")
+        RegKey.SetValue("margin_right", "0")
         RegKey.SetValue("Shrink_To_Fit", "no")
         RegKey.Close()
 

@@ -7,7 +7,7 @@ Public Class FormKort
         Dim regKey As Microsoft.Win32.RegistryKey
         ' This writes fixed values, 0.75 margins and the header and footer strings below, whatever
         ' was stored before Print was clicked.
-        regKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        regKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
         regKey.SetValue("footer", "&u&b&d")
         regKey.SetValue("header", "&w&bPage &p of &P")
         regKey.SetValue("margin_bottom", "0.75")
@@ -57,7 +57,7 @@ Public Class FormKort
         ' These are the per-user Internet Explorer page setup values read by the WebBrowser print
         ' preview. Empty header and footer, zero margins and no shrink-to-fit let the grid fill
         ' the page.
-        regKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+        regKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
         regKey.SetValue("footer", "")
         regKey.SetValue("header", "")
         regKey.SetValue("margin_bottom", "0")

@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Stand-in for Internet Explorer's page setup key. On Windows, Internet Explorer creates
-# HKCU\Software\Microsoft\Internet Explorer\PageSetup, and the sheets expect it to exist. Mono keeps
+# HKCU\Software\Microsoft\Internet Explorer\PageSetup, which the sheets then open. Mono keeps
 # the per-user registry in ~/.mono/registry: this creates the key there, holding the defaults that
 # the sheets write back on close, when it is missing, and leaves an existing key as it is.
 set -e

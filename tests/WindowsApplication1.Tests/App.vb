@@ -13,6 +13,8 @@ Friend Module App
     ' Only the program's thread touches Windows Forms until Form1 is up: Mono's X11 driver starts on
     ' the first thread that does.
     Private Function Start() As Form
+        ' The program's users run it in Swedish, where numbers are written with a decimal comma.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("sv-SE")
         Dim shown As Form = Nothing
         Dim ready As New ManualResetEventSlim()
         Dim program As New Thread(Sub()
@@ -64,19 +66,45 @@ Friend Module App
     Public ReadOnly Defaults As New Dictionary(Of String, String) From {
         {"footer", "&u&b&d"}, {"header", "&w&bPage &p of &P"}, {"margin_bottom", "0.75"}}
 
-    ''' <summary>Marks the values unset in the page setup key, runs the step and asserts that it wrote them.</summary>
-    Public Sub AssertWrites(values As Dictionary(Of String, String), stepThatWrites As Action)
-        Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
-            For Each name In values.Keys
-                key.SetValue(name, "unset")
-            Next
-        End Using
+    ''' <summary>
+    ''' Marks the values unset in the page setup key, or deletes the key, runs the step and asserts
+    ''' that it wrote them, as strings like every value in the key.
+    ''' </summary>
+    Public Sub AssertWrites(values As Dictionary(Of String, String), stepThatWrites As Action, Optional withoutKey As Boolean = False)
+        If withoutKey Then
+            My.Computer.Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Internet Explorer\PageSetup", False)
+        Else
+            Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup", True)
+                For Each name In values.Keys
+                    key.SetValue(name, "unset")
+                Next
+            End Using
+        End If
         stepThatWrites()
         Using key = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\PageSetup")
             For Each pair In values
                 Assert.Equal(pair.Value, CStr(key.GetValue(pair.Key)))
             Next
+            For Each name In key.GetValueNames()
+                Assert.Equal(Microsoft.Win32.RegistryValueKind.String, key.GetValueKind(name))
+            Next
         End Using
     End Sub
+
+    ''' <summary>Runs the step, closing each modal dialog that it opens; returns how many it closed.</summary>
+    Public Function ClosingDialogs(stepThatShows As Action) As Integer
+        Dim closed = 0
+        Using closer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each dialog In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            closed += 1
+                                            dialog.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            stepThatShows()
+        End Using
+        Return closed
+    End Function
 
 End Module

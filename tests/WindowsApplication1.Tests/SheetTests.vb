@@ -17,17 +17,7 @@ Public Class SheetTests
                     For i = 0 To boxes.Count - 1
                         boxes(i).Text = i & Typed
                     Next
-                    Dim reminders = 0
-                    Using closer As New Timer With {.Interval = 50}
-                        AddHandler closer.Tick, Sub()
-                                                    For Each dialog In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
-                                                        reminders += 1
-                                                        dialog.Close()
-                                                    Next
-                                                End Sub
-                        closer.Start()
-                        AssertWrites(PrintSetup, Sub() Press(sheet, "Button1"))
-                    End Using
+                    Dim reminders = ClosingDialogs(Sub() AssertWrites(PrintSetup, Sub() Press(sheet, "Button1")))
                     Assert.Equal(If(sheetName = "FormKort", 1, 0), reminders)
                     For i = 0 To boxes.Count - 1
                         Assert.Equal(i & Typed, boxes(i).Text)
@@ -46,6 +36,23 @@ Public Class SheetTests
                     AssertWrites(PrintSetup, Sub() Press(sheet, "Button1"))
                     Assert.Equal(before, Texts(sheet))
                 End Sub)
+    End Sub
+
+    ' Where Internet Explorer has not yet made its page setup key, Skriv ut and the close make it.
+    <Theory>
+    <InlineData("Button1", "Form2")>
+    <InlineData("Button2", "Form3")>
+    <InlineData("Button3", "Form6")>
+    <InlineData("Button4", "FormEtikett")>
+    <InlineData("Button5", "FormKort")>
+    Public Sub SkrivUtAndCloseWriteAMissingPageSetupKey(form1Button As String, sheetName As String)
+        Ui(Sub(form1)
+               Press(form1, form1Button)
+               Dim sheet As Form = Application.OpenForms(sheetName)
+               ClosingDialogs(Sub() AssertWrites(PrintSetup, Sub() Press(sheet, "Button1"), withoutKey:=True))
+               AssertWrites(Defaults, Sub() sheet.Close(), withoutKey:=True)
+               Assert.True(form1.Visible)
+           End Sub)
     End Sub
 
     <Theory>
