@@ -26,6 +26,7 @@ Public Class Form3
         pageSetup.SetValue("margin_top", "0.75")
         pageSetup.SetValue("margin_left", "0.75")
         pageSetup.SetValue("margin_right", "0.75")
+        pageSetup.Close()
 
         ' When the close comes from Button2, Form1.Show is called again right after this. Showing
         ' a form that is already visible has no further effect.

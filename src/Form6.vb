@@ -57,7 +57,7 @@ Public Class Form6
         ' 12, 11, 10), which matches the on-screen Ruta 1-17. Reordering those calls reorders the
         ' printout.
         For Each ctl As Object In Controls
-            If TypeOf ctl Is TextBox Then k += "<tr><td>" & DirectCast(ctl, TextBox).Text & "</td></tr>"
+            If TypeOf ctl Is TextBox Then k += "<tr><td>" & Net.WebUtility.HtmlEncode(DirectCast(ctl, TextBox).Text) & "</td></tr>"
         Next
         k += "</table></center></body></html>"
         ' Assigning DocumentText raises DocumentCompleted, which opens the preview.

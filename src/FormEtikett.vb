@@ -67,10 +67,10 @@ Public Class FormEtikett
             If TypeOf c Is TextBox Then
                 ' Even positions open a row and odd ones close it, so the 34 boxes fill 17 rows.
                 If iCount = 0 Then
-                    sTexts = sTexts & "<tr><td>" & DirectCast(c, TextBox).Text & "</td>"
+                    sTexts = sTexts & "<tr><td>" & Net.WebUtility.HtmlEncode(DirectCast(c, TextBox).Text) & "</td>"
                     iCount = 1
                 Else
-                    sTexts = sTexts & "<td>" & DirectCast(c, TextBox).Text & "</td></tr>"
+                    sTexts = sTexts & "<td>" & Net.WebUtility.HtmlEncode(DirectCast(c, TextBox).Text) & "</td></tr>"
                     iCount = 0
                 End If
             End If
