@@ -8,7 +8,7 @@ Public Class Form2
     ''' Writes the Internet Explorer page setup values back to the ones given here, after
     ''' Button1_Click cleared them. This runs on every close, including through Button2.
     ''' </summary>
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub Form2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
 
         ' CreateSubKey opens the PageSetup key for writing, and makes it where it is missing.
         With My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")

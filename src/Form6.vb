@@ -4,7 +4,7 @@ Imports System.ComponentModel
 
 Public Class Form6
 
-    Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub Form6_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         ' Writes fixed values, not the ones in place before printing.
         Dim regKeyHKCU As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")
         regKeyHKCU.SetValue("footer", "&u&b&d")
@@ -68,7 +68,7 @@ Public Class Form6
         WebBrowser1.ShowPrintPreviewDialog()
     End Sub
 
-    Private Sub FormEtikett_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

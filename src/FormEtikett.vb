@@ -6,7 +6,7 @@ Public Class FormEtikett
     ''' <summary>
     ''' Runs for Button4 and the close box alike, resetting page setup to these fixed values.
     ''' </summary>
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub FormEtikett_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         'Get the RegistryKey for writing - CreateSubKey makes it where it is missing
         Dim RegKey As RegistryKey
         RegKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\PageSetup")

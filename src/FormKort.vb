@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class FormKort
 
-    Private Sub Form1_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.FormClosing
+    Private Sub FormKort_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.FormClosing
         Dim regKey As Microsoft.Win32.RegistryKey
         ' This writes fixed values, 0.75 margins and the header and footer strings below, whatever
         ' was stored before Print was clicked.
