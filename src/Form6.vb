@@ -50,18 +50,17 @@ Public Class Form6
         regKeyHKCU.SetValue("Shrink_To_Fit", "no")
         regKeyHKCU.Close()
 
-        Dim i As Integer = 0
-        Dim k As String = "<html><style>html, body {margin:0;padding:0;height:100%;width:100%;}table {font-size:18pt;overflow:hidden;width:50%;text-align:center;vertical-align:middle;}td {height:1.65cm;min-height:1.65cm;max-height:1.65cm;margin:0;padding:0;}</style><body><center><table border='0'>"
+        Dim html As String = "<html><style>html, body {margin:0;padding:0;height:100%;width:100%;}table {font-size:18pt;overflow:hidden;width:50%;text-align:center;vertical-align:middle;}td {height:1.65cm;min-height:1.65cm;max-height:1.65cm;margin:0;padding:0;}</style><body><center><table border='0'>"
 
         ' Rows follow the Controls.Add order in the designer (TextBox1-9, then 17, 16, 13, 14, 15,
         ' 12, 11, 10), which matches the on-screen Ruta 1-17. Reordering those calls reorders the
         ' printout.
         For Each ctl As Object In Controls
-            If TypeOf ctl Is TextBox Then k += "<tr><td>" & Net.WebUtility.HtmlEncode(DirectCast(ctl, TextBox).Text) & "</td></tr>"
+            If TypeOf ctl Is TextBox Then html += "<tr><td>" & Net.WebUtility.HtmlEncode(DirectCast(ctl, TextBox).Text) & "</td></tr>"
         Next
-        k += "</table></center></body></html>"
+        html += "</table></center></body></html>"
         ' Assigning DocumentText raises DocumentCompleted, which opens the preview.
-        WebBrowser1.DocumentText = k
+        WebBrowser1.DocumentText = html
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
